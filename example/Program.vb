@@ -1,0 +1,7 @@
+Module Program
+
+    Sub Main()
+        Console.WriteLine(New BufferedLog())
+    End Sub
+
+End Module
